@@ -178,8 +178,8 @@ Public Class Form1
         lblKeta.Text = ""
         txtN.Text = ""
 
-        ActiveForm.Text = projectnamae + filepath
-        ActiveForm.Refresh()
+        Me.Text = projectnamae + filepath
+        Me.Refresh()
 
     End Sub
 

@@ -3,36 +3,40 @@
 
 Module Driver
 
-    ' Shows a new Form1 and waits until it is the active window, as the handlers need.
     Function NewForm() As Form1
         Dim f As New Form1()
         f.Show()
+        Return f
+    End Function
+
+    ' Clicks the menu item on the active window, as a user does, and answers each modal dialog
+    ' it opens with Enter. Returns the message of a MsgBox (read from Mono's message box form),
+    ' or Nothing when none was shown.
+    Function Click(f As Form1, item As MenuItem) As String
         f.Activate()
         Dim limit As Date = Now.AddSeconds(10)
         Do While Form.ActiveForm IsNot f AndAlso Now < limit
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
-        Return f
-    End Function
-
-    ' Clicks the menu item and answers the modal dialog it opens with Enter. Returns the
-    ' message of a MsgBox (read from Mono's message box form), or Nothing when none was shown.
-    Function Click(f As Form1, item As MenuItem) As String
         Dim message As String = Nothing
+        Dim answered As Form = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
             Sub()
                 Dim d As Form = Form.ActiveForm
-                If d Is Nothing OrElse d Is f Then Return
-                timer.Stop()
+                If d Is Nothing OrElse d Is f OrElse d Is answered Then Return
+                answered = d
                 Dim field = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                message = If(field Is Nothing, "", field.GetValue(d))
+                If field IsNot Nothing Then message = field.GetValue(d)
                 SendKeys.Send("{ENTER}")
             End Sub
         timer.Start()
-        item.PerformClick()
-        timer.Dispose()
+        Try
+            item.PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
         Return message
     End Function
 
