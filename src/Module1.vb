@@ -26,9 +26,10 @@ Module Module1
 
         '先頭のブロック以外は k 桁に 0 で埋める
         Dim sb As New System.Text.StringBuilder(c(i).ToString(), (i + 1) * k)
-        For i = i - 1 To 0 Step -1
-            sb.Append(c(i).ToString().PadLeft(k, "0"c))
-        Next i
+        Dim j As Integer
+        For j = i - 1 To 0 Step -1
+            sb.Append(c(j).ToString().PadLeft(k, "0"c))
+        Next j
 
         Return sb.ToString()
     End Function
