@@ -43,7 +43,7 @@ Public Class Form1
         k = Val(NumericUpDown1.Text)
 
         If Val(txtN.Text) > 1 Then
-            n = Val(txtN.Text) - 1
+            n = Math.Min(Val(txtN.Text) - 1, Integer.MaxValue)
         Else
             MsgBox("Error nが2より小さいです")
             Exit Sub
@@ -104,8 +104,9 @@ Public Class Form1
         Dim timesb As Integer = Second(Now)
 
         ' Time is counted in whole seconds from clock fields; 10:59:58 to 11:00:03 gives 3600 -
-        ' 3540 - 55 = 5.
+        ' 3540 - 55 = 5, and a run past midnight adds a day.
         timehk = (timehb - timeha) * 60 * 60 + (timemb - timema) * 60 + (timesb - timesa)
+        If timehk < 0 Then timehk = timehk + 24 * 60 * 60
         lblTime.Text = Str(timehk)
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -144,32 +145,35 @@ Public Class Form1
             Exit Sub
         End If
 
-        filepath = OpenFileDialog1.FileName
-
         Dim r As Integer = 1
 
-        FileOpen(1, filepath, OpenMode.Input)
+        FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
         Dim t As String
-
-        Input(1, t)
-
-        ' A file whose first field is not this tag is closed and rejected before its values are
-        ' read.
-        If t <> "TbaichoKasanSeino" Then
-            FileClose(1)
-            MsgBox("ファイルが違います")
-            Exit Sub
-        End If
-
         Dim s As String
-        Input(1, s)
         Dim u As String
-        Input(1, u)
         Dim v As String
-        Input(1, v)
 
-        FileClose(1)
+        ' The file is closed even when a field is missing and a read throws.
+        Try
+            Input(1, t)
+
+            ' A file whose first field is not this tag is closed and rejected before its values are
+            ' read, and its path is not kept.
+            If t <> "TbaichoKasanSeino" Then
+                FileClose(1)
+                MsgBox("ファイルが違います")
+                Exit Sub
+            End If
+
+            Input(1, s)
+            Input(1, u)
+            Input(1, v)
+        Finally
+            FileClose(1)
+        End Try
+
+        filepath = OpenFileDialog1.FileName
 
         txtA0.Text = s
         txtA1.Text = u

@@ -53,6 +53,9 @@ Public Class MenuTests
         Assert.Equal("0", f.txtA0.Text)
         Assert.Equal("1", f.txtA1.Text)
         Assert.Equal(title, f.Text)
+        ' The refused file's path is not kept, so overwrite still refuses and leaves that file alone.
+        Assert.Equal("まだ、保存されていません", Click(f, f.MenuItem7))
+        Assert.Equal("""Other"",""21"",""34"",""55"",", IO.File.ReadAllText(path))
         f.Close()
     End Sub
 
