@@ -147,7 +147,7 @@ Public Class Form1
 
         Dim r As Integer = 1
 
-        FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
+        FileOpen(r, OpenFileDialog1.FileName, OpenMode.Input)
 
         Dim t As String
         Dim s As String
@@ -156,21 +156,21 @@ Public Class Form1
 
         ' The file is closed even when a field is missing and a read throws.
         Try
-            Input(1, t)
+            Input(r, t)
 
             ' A file whose first field is not this tag is closed and rejected before its values are
             ' read, and its path is not kept.
             If t <> "TbaichoKasanSeino" Then
-                FileClose(1)
+                FileClose(r)
                 MsgBox("ファイルが違います")
                 Exit Sub
             End If
 
-            Input(1, s)
-            Input(1, u)
-            Input(1, v)
+            Input(r, s)
+            Input(r, u)
+            Input(r, v)
         Finally
-            FileClose(1)
+            FileClose(r)
         End Try
 
         filepath = OpenFileDialog1.FileName
